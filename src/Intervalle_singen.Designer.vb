@@ -1,0 +1,184 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Intervalle_singen
+    Inherits System.Windows.Forms.Form
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Intervalle_singen))
+        Me.AuswertungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AuswertungToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.cmdZielton = New System.Windows.Forms.Button()
+        Me.Cmdgut = New System.Windows.Forms.Button()
+        Me.cmdschlecht = New System.Windows.Forms.Button()
+        Me.lblAufgabe = New System.Windows.Forms.Label()
+        Me.cmdEnde = New System.Windows.Forms.Button()
+        Me.cmdKadenzwaehlen = New System.Windows.Forms.Button()
+        Me.cmdKadenzspielen = New System.Windows.Forms.Button()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'AuswertungToolStripMenuItem
+        '
+        Me.AuswertungToolStripMenuItem.Name = "AuswertungToolStripMenuItem"
+        Me.AuswertungToolStripMenuItem.Size = New System.Drawing.Size(94, 20)
+        Me.AuswertungToolStripMenuItem.Text = "&Trainingslager"
+        '
+        'AuswertungToolStripMenuItem1
+        '
+        Me.AuswertungToolStripMenuItem1.Name = "AuswertungToolStripMenuItem1"
+        Me.AuswertungToolStripMenuItem1.Size = New System.Drawing.Size(83, 20)
+        Me.AuswertungToolStripMenuItem1.Text = "Au&swertung"
+        '
+        'OptionenToolStripMenuItem
+        '
+        Me.OptionenToolStripMenuItem.Name = "OptionenToolStripMenuItem"
+        Me.OptionenToolStripMenuItem.Size = New System.Drawing.Size(69, 20)
+        Me.OptionenToolStripMenuItem.Text = "&Optionen"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AuswertungToolStripMenuItem, Me.AuswertungToolStripMenuItem1, Me.OptionenToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(484, 24)
+        Me.MenuStrip1.TabIndex = 2
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'cmdZielton
+        '
+        Me.cmdZielton.Location = New System.Drawing.Point(426, 30)
+        Me.cmdZielton.Name = "cmdZielton"
+        Me.cmdZielton.Size = New System.Drawing.Size(50, 50)
+        Me.cmdZielton.TabIndex = 13
+        Me.cmdZielton.Text = "Ton &2"
+        Me.cmdZielton.UseVisualStyleBackColor = True
+        '
+        'Cmdgut
+        '
+        Me.Cmdgut.Location = New System.Drawing.Point(368, 89)
+        Me.Cmdgut.Name = "Cmdgut"
+        Me.Cmdgut.Size = New System.Drawing.Size(50, 50)
+        Me.Cmdgut.TabIndex = 14
+        Me.Cmdgut.Text = "&+"
+        Me.Cmdgut.UseVisualStyleBackColor = True
+        '
+        'cmdschlecht
+        '
+        Me.cmdschlecht.Location = New System.Drawing.Point(426, 89)
+        Me.cmdschlecht.Name = "cmdschlecht"
+        Me.cmdschlecht.Size = New System.Drawing.Size(50, 50)
+        Me.cmdschlecht.TabIndex = 15
+        Me.cmdschlecht.Text = "&-"
+        Me.cmdschlecht.UseVisualStyleBackColor = True
+        '
+        'lblAufgabe
+        '
+        Me.lblAufgabe.AutoSize = True
+        Me.lblAufgabe.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.lblAufgabe.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblAufgabe.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblAufgabe.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAufgabe.Location = New System.Drawing.Point(12, 33)
+        Me.lblAufgabe.MinimumSize = New System.Drawing.Size(340, 157)
+        Me.lblAufgabe.Name = "lblAufgabe"
+        Me.lblAufgabe.Size = New System.Drawing.Size(340, 157)
+        Me.lblAufgabe.TabIndex = 16
+        '
+        'cmdEnde
+        '
+        Me.cmdEnde.Location = New System.Drawing.Point(426, 144)
+        Me.cmdEnde.Name = "cmdEnde"
+        Me.cmdEnde.Size = New System.Drawing.Size(50, 50)
+        Me.cmdEnde.TabIndex = 18
+        Me.cmdEnde.Text = "&Ende"
+        Me.cmdEnde.UseVisualStyleBackColor = True
+        '
+        'cmdKadenzwaehlen
+        '
+        Me.cmdKadenzwaehlen.Location = New System.Drawing.Point(368, 30)
+        Me.cmdKadenzwaehlen.Name = "cmdKadenzwaehlen"
+        Me.cmdKadenzwaehlen.Size = New System.Drawing.Size(50, 50)
+        Me.cmdKadenzwaehlen.TabIndex = 19
+        Me.cmdKadenzwaehlen.Text = "Ton &1"
+        Me.cmdKadenzwaehlen.UseVisualStyleBackColor = True
+        '
+        'cmdKadenzspielen
+        '
+        Me.cmdKadenzspielen.Location = New System.Drawing.Point(368, 144)
+        Me.cmdKadenzspielen.Name = "cmdKadenzspielen"
+        Me.cmdKadenzspielen.Size = New System.Drawing.Size(50, 50)
+        Me.cmdKadenzspielen.TabIndex = 17
+        Me.cmdKadenzspielen.UseVisualStyleBackColor = True
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Enabled = True
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(466, 7)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.OcxState = CType(resources.GetObject("AxWindowsMediaPlayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(0, 0)
+        Me.AxWindowsMediaPlayer1.TabIndex = 20
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'Intervalle_singen
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(484, 203)
+        Me.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.Controls.Add(Me.cmdZielton)
+        Me.Controls.Add(Me.Cmdgut)
+        Me.Controls.Add(Me.cmdschlecht)
+        Me.Controls.Add(Me.lblAufgabe)
+        Me.Controls.Add(Me.cmdEnde)
+        Me.Controls.Add(Me.cmdKadenzwaehlen)
+        Me.Controls.Add(Me.cmdKadenzspielen)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximumSize = New System.Drawing.Size(500, 241)
+        Me.MinimumSize = New System.Drawing.Size(500, 241)
+        Me.Name = "Intervalle_singen"
+        Me.Text = "Intervalle singen"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents AuswertungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AuswertungToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents cmdZielton As System.Windows.Forms.Button
+    Friend WithEvents Cmdgut As System.Windows.Forms.Button
+    Friend WithEvents cmdschlecht As System.Windows.Forms.Button
+    Friend WithEvents lblAufgabe As System.Windows.Forms.Label
+    Friend WithEvents cmdEnde As System.Windows.Forms.Button
+    Friend WithEvents cmdKadenzwaehlen As System.Windows.Forms.Button
+    Friend WithEvents cmdKadenzspielen As System.Windows.Forms.Button
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+
+End Class
