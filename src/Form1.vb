@@ -103,6 +103,8 @@ Partial Public Class Vierklänge_trainieren
     End Sub
 #End Region
 
+    Private p As Integer
+
     'Bestimmen des Grundtons und der Töne, die um die Distanz von der Grundtone abweichen
     Private Sub Aufgabe()
 

@@ -140,7 +140,7 @@ Public Class Hören_Stufen_Trainieren
     ''' </summary>
     Private Sub CmdAufgabe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAufgabeDur.Click
         DurchgangszahlDur += 1
-        If DurchgangszahlDur >= DurchgangszahlTraining_Stufen Then
+        If DurchgangszahlDur >= DurchgangszahlTraining_Stufenhoeren Then
             Zyklus_ende.ShowDialog()
             DurchgangszahlDur = -1 ' Neustart beim nächsten Durchgang
         Else
@@ -186,7 +186,7 @@ Public Class Hören_Stufen_Trainieren
         cmdZieltonDur.Text = "&2" & vbNewLine & "Stufe"
         CmdAufgabeDur.Text = "Auf-" & vbNewLine & "&gabe"
 
-        gemeinsameaufgaben_Stufen.DurchgangszahlTraining_bestimmen_Stufen()
+        DurchgangszahlTraining_bestimmen_Stufenhoeren()
         ' Both counters start at -1 so the first Aufgabe click brings them to 0. The Zyklus_ende
         ' branches reset to the same value.
         DurchgangszahlDur = -1
@@ -265,7 +265,7 @@ Public Class Hören_Stufen_Trainieren
     ''' </summary>
     Private Sub cmdNeueTonartMoll_Click(sender As Object, e As EventArgs) Handles cmdNeueTonartMoll.Click
         DurchgangszahlMoll += 1
-        If DurchgangszahlMoll >= DurchgangszahlTraining_Stufen Then
+        If DurchgangszahlMoll >= DurchgangszahlTraining_Stufenhoeren Then
             Zyklus_ende.ShowDialog()
             DurchgangszahlMoll = -1 ' Neustart beim nächsten Durchgang
         Else

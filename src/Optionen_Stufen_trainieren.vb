@@ -11,7 +11,7 @@ Public Class Optionen_Stufen_Trainieren
     ''' Only this button saves; closing the window any other way leaves the stored count unchanged.
     ''' </summary>
     Private Sub cmdOptspeichern_Click(sender As System.Object, e As System.EventArgs) Handles cmdOptspeichern.Click
-        XDoc_Stufen.<Intervalldaten>.<durchgangszahl>.<Durchgang>(2).Value = NumDurchgangszahl_Stufen_Trainieren.Value
+        XDoc_Stufen.<Intervalldaten>.<durchgangszahl>.<Durchgang>(1).Value = NumDurchgangszahl_Stufen_Trainieren.Value
         XML_Speichern_Stufen()
 
     End Sub

@@ -6,8 +6,9 @@ Public Class Optionen_Vierklänge_trainieren
     Private Sub vierklänge_Optionen_Trainieren_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         DurchgangszahlTraining_bestimmen_Vierklänge()
-        ' Index 2 is the third Durchgang element, because the index is zero-based.
-        XDoc_Vierklänge.<Vierklängedaten>.<durchgangszahl>.<Durchgang>(2).Value = NumDurchgangszahlTraining_vierklänge.Value
+        ' Index 1 is the second Durchgang element, the training count that
+        ' DurchgangszahlTraining_bestimmen_Vierklänge reads.
+        XDoc_Vierklänge.<Vierklängedaten>.<durchgangszahl>.<Durchgang>(1).Value = NumDurchgangszahlTraining_vierklänge.Value
         XML_Speichern_Vierklänge()
 
     End Sub

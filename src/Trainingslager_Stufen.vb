@@ -335,7 +335,7 @@ Public Class Trainingslager_Stufen
     End Sub
 
     Private Sub AuswertungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AuswertungToolStripMenuItem.Click
-
+        Höre_Stufen_auswerten.ShowDialog()
     End Sub
 
     Private Sub cmdTonartMoll_Click(sender As Object, e As EventArgs) Handles cmdTonartMoll.Click
