@@ -239,7 +239,6 @@ Public Class Dreiklänge_trainieren
     ''' sets taginfo. If no Tag matches, nothing is checked and taginfo stays 0.
     ''' </summary>
     Private Sub Dreiklänge_trainieren_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Aufgabenauslesen_Dreiklänge()
         DurchgangszahlTraining_bestimmen_Dreiklänge()
 
         ' The line break lets the label fit the 50x50 button. The ampersand makes Alt+G the

@@ -46,7 +46,6 @@ Public Class Tonalimaginieren_Trainingslager
     ''' task stays checked when none matches.
     ''' </summary>
     Private Sub Tonalimaginieren_Trainingslager_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Aufgabenauslesen_Tonalimaginieren()
         RadioButton1.Checked = True
         For Each Seite As TabPage In TabControl1.TabPages
             For Each Knopf As RadioButton In Seite.Controls

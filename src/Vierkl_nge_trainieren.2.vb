@@ -2,12 +2,11 @@ Partial Public Class Vierklänge_trainieren
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Sets up a practice session: loads the exercises, fixes the number of runs, seeds the random
-    ''' generator, then preselects the group and tab passed in through Übergabe_Vierklänge.
+    ''' Sets up a practice session: fixes the number of runs, seeds the random generator, then
+    ''' preselects the group and tab passed in through Übergabe_Vierklänge.
     ''' </summary>
     Private Sub Vierklänge_trainieren_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        Aufgabenauslesen_Vierklänge()
         Vierklänge_gemeinsame_Schritte.DurchgangszahlTraining_bestimmen_Vierklänge()
 
         ' Seeds Rnd from the system timer, so each session gets a different random sequence
