@@ -158,8 +158,7 @@ Public Class IntervalleTests
                                       Assert.Equal(0, Zyklusenden)
                                   End If
                               Next
-                              Beim_Zeigen(Of Intervalle_auswerten)(Sub(a) Return)
-                              t.AuswertungToolStripMenuItem.PerformClick()
+                              Assert.True(Zeigt(Of Intervalle_auswerten)(AddressOf t.AuswertungToolStripMenuItem.PerformClick))
                           End Sub)
                       Übung.AuswertungToolStripMenuItem.PerformClick()
                       Assert.Equal(1, Zyklusenden)

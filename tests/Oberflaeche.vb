@@ -39,7 +39,10 @@ Friend Module Oberfläche
         Return Ordner
     End Function
 
-    ''' <summary>Runs the step on the UI thread, closes the forms it leaves open and rethrows what it throws.</summary>
+    ''' <summary>
+    ''' Runs the step on the UI thread, then closes the forms it leaves open and disposes the
+    ''' program's default form instances, and rethrows what the step throws.
+    ''' </summary>
     Sub Ausführen(ByVal Schritt As Action)
         Dim Fehler As Exception = Nothing
         Dim Fertig As New ManualResetEventSlim()
@@ -58,6 +61,9 @@ Friend Module Oberfläche
                              Wartende.Clear()
                              For Each Offen In Application.OpenForms.Cast(Of Form)().ToList()
                                  Offen.Close()
+                             Next
+                             For Each Fenster In Formulare.GetType().GetProperties()
+                                 Fenster.SetValue(Formulare, Nothing)
                              Next
                              Console.SetOut(Alt)
                              Fertig.Set()
@@ -101,6 +107,14 @@ Friend Module Oberfläche
         Wartende.Add(Prüfer)
     End Sub
 
+    ''' <summary>Whether the action shows a form of type T (which is closed again).</summary>
+    Function Zeigt(Of T As Form)(ByVal Auslöser As Action) As Boolean
+        Dim Gezeigt = False
+        Beim_Zeigen(Of T)(Sub(f) Gezeigt = True)
+        Auslöser()
+        Return Gezeigt
+    End Function
+
     ''' <summary>What the data file in the working folder holds now.</summary>
     Function Daten(ByVal Name As String) As XDocument
         Return XDocument.Load(Path.Combine(Arbeitsordner, Name))
@@ -115,6 +129,15 @@ Friend Module Oberfläche
     Function Ton(ByVal Datei As String) As Integer
         Return CInt(Datei.Replace(".mp3", ""))
     End Function
+
+    ''' <summary>Lets the form's timers run for the given time.</summary>
+    Sub Warten(ByVal Millisekunden As Integer)
+        Dim Ende = Date.Now.AddMilliseconds(Millisekunden)
+        While Date.Now < Ende
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
 
     ''' <summary>What the control's Paint handlers draw, in its client coordinates.</summary>
     Function Zeichnung(ByVal Fläche As Control) As Bitmap
