@@ -124,7 +124,7 @@ Partial Class Vierklänge_auswerten
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(780, 385)
+        Me.TabControl1.Size = New System.Drawing.Size(780, 410)
         Me.TabControl1.TabIndex = 1
         '
         'TabPage1
@@ -156,7 +156,7 @@ Partial Class Vierklänge_auswerten
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(772, 359)
+        Me.TabPage1.Size = New System.Drawing.Size(772, 384)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Septakkorde aufwärts"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -185,7 +185,7 @@ Partial Class Vierklänge_auswerten
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage2.Size = New System.Drawing.Size(772, 359)
+        Me.TabPage2.Size = New System.Drawing.Size(772, 384)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "weitere Vierklänge aufwärts"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -215,7 +215,7 @@ Partial Class Vierklänge_auswerten
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage3.Size = New System.Drawing.Size(772, 359)
+        Me.TabPage3.Size = New System.Drawing.Size(772, 384)
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "Septakkorde abwärts"
         Me.TabPage3.UseVisualStyleBackColor = True
@@ -242,7 +242,7 @@ Partial Class Vierklänge_auswerten
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage4.Size = New System.Drawing.Size(772, 359)
+        Me.TabPage4.Size = New System.Drawing.Size(772, 384)
         Me.TabPage4.TabIndex = 3
         Me.TabPage4.Text = "weitere Vierklänge abwärts"
         Me.TabPage4.UseVisualStyleBackColor = True
@@ -969,7 +969,7 @@ Partial Class Vierklänge_auswerten
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(352, 390)
+        Me.Button1.Location = New System.Drawing.Point(352, 415)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 2
@@ -980,7 +980,7 @@ Partial Class Vierklänge_auswerten
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(780, 420)
+        Me.ClientSize = New System.Drawing.Size(780, 445)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Button1)
         Me.Name = "Vierklänge_auswerten"
