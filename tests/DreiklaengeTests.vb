@@ -16,10 +16,12 @@ Public Class DreiklaengeTests
                       Assert.Equal({Grundton, Grundton + CInt(Distanz_1_Dreiklänge(i)), Grundton + CInt(Distanz_2_Dreiklänge(i))},
                                    {Ton(Spieler.AxWindowsMediaPlayer1.URL), Ton(Spieler.AxWindowsMediaPlayer2.URL), Ton(Spieler.AxWindowsMediaPlayer3.URL)})
                       Spieler.AxWindowsMediaPlayer2.URL = ""
+                      Übung.Timer1.Interval = 50
+                      Übung.Timer2.Interval = 50
                       Übung.Button1.PerformClick()
                       Assert.Equal(Grundton, Ton(Spieler.AxWindowsMediaPlayer4.URL))
                       Assert.Equal("", Spieler.AxWindowsMediaPlayer2.URL)
-                      Warten(2200)
+                      Warten(300)
                       Assert.Equal(Grundton + CInt(Distanz_2_Dreiklänge(i)), Ton(Spieler.AxWindowsMediaPlayer2.URL))
                       Dim Vorher = Levels("Dreiklang.xml")
                       Übung.Cmdgut.PerformClick()
@@ -143,8 +145,10 @@ Public Class DreiklaengeTests
                                       Assert.Equal(0, Zyklusenden)
                                   End If
                               Next
+                              t.Timer1.Interval = 50
+                              t.Timer2.Interval = 50
                               t.Button2.PerformClick()
-                              Warten(2200)
+                              Warten(300)
                               Assert.Equal(Ton(t.AxWindowsMediaPlayer4.URL) - 9, Ton(t.AxWindowsMediaPlayer2.URL))
                               Assert.True(Zeigt(Of Dreiklänge_auswerten)(AddressOf t.AuswertungToolStripMenuItem.PerformClick))
                           End Sub)

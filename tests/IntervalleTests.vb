@@ -16,7 +16,9 @@ Public Class IntervalleTests
                       Dim Vorher = Levels("intervalle.xml")
                       Übung.Cmdgut.PerformClick()
                       Nur_geändert(Vorher, Levels("intervalle.xml"), i, -0.1)
-                      Übung.Close()
+                      Übung.cmdEnde.PerformClick()
+                      Assert.True(Formulare.Aufgabe_wählen.Visible)
+                      Assert.False(Übung.Visible)
                   End Sub)
     End Sub
 

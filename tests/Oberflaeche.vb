@@ -91,7 +91,7 @@ Friend Module Oberfläche
 
     ''' <summary>
     ''' Once a form of type T shows (inside the modal loop that shows it), runs the step on it and
-    ''' closes it.
+    ''' closes it, unless the step closed it.
     ''' </summary>
     Sub Beim_Zeigen(Of T As Form)(ByVal Schritt As Action(Of T))
         Dim Prüfer As EventHandler = Nothing
@@ -100,8 +100,12 @@ Friend Module Oberfläche
                      If Fenster Is Nothing Then Return
                      RemoveHandler Application.Idle, Prüfer
                      Wartende.Remove(Prüfer)
+                     Dim Geschlossen = False
+                     Dim Merker As FormClosingEventHandler = Sub(f, g) Geschlossen = True
+                     AddHandler Fenster.FormClosing, Merker
                      Schritt(Fenster)
-                     Fenster.Close()
+                     RemoveHandler Fenster.FormClosing, Merker
+                     If Not Geschlossen Then Fenster.Close()
                  End Sub
         AddHandler Application.Idle, Prüfer
         Wartende.Add(Prüfer)
