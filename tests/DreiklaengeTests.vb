@@ -165,10 +165,7 @@ Public Class DreiklaengeTests
                       Dim Auswertung = Formulare.Dreiklänge_auswerten
                       Auswertung.Show()
                       Dim Bild = Zeichnung(Auswertung)
-                      Assert.Equal(Color.GreenYellow.ToArgb(), Bild.GetPixel(225, 105).ToArgb())
-                      Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(215, 105).ToArgb())
-                      Assert.Equal(Color.Red.ToArgb(), Bild.GetPixel(660, 165).ToArgb())
-                      Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(670, 165).ToArgb())
+                      Balken_prüfen(Bild, New Point(260, 105), New Point(636, 165))
                       Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 45).ToArgb())
                   End Sub)
     End Sub

@@ -178,11 +178,8 @@ Public Class IntervalleAuswertungTests
                       Dim Auswertung = Formulare.Intervalle_auswerten
                       Auswertung.Show()
                       Dim Bild = Zeichnung(Auswertung)
-                      ' kleine Terz aufwärts (row 2): green from 259 to 219; kleine Terz abwärts (right column, row 2): red from 637 to 667.
-                      Assert.Equal(Color.GreenYellow.ToArgb(), Bild.GetPixel(225, 80).ToArgb())
-                      Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(215, 80).ToArgb())
-                      Assert.Equal(Color.Red.ToArgb(), Bild.GetPixel(660, 80).ToArgb())
-                      Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(670, 80).ToArgb())
+                      ' kleine Terz aufwärts and abwärts stand in row 2 of the left and the right column.
+                      Balken_prüfen(Bild, New Point(260, 80), New Point(636, 80))
                       ' Level 6 draws no bar.
                       Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(250, 50).ToArgb())
                       Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 50).ToArgb())

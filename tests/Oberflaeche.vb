@@ -154,6 +154,17 @@ Friend Module Oberfläche
         Return Bild
     End Function
 
+    ''' <summary>
+    ''' Asserts the bars on the scale of the evaluations: a task at Level 4 ends green 40 px left of
+    ''' its zero line, one at Level 9 red 30 px right of its zero line (points: zero line and row).
+    ''' </summary>
+    Sub Balken_prüfen(ByVal Bild As Bitmap, ByVal Vier As Point, ByVal Neun As Point)
+        Assert.Equal(Color.GreenYellow.ToArgb(), Bild.GetPixel(Vier.X - 35, Vier.Y).ToArgb())
+        Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(Vier.X - 45, Vier.Y).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), Bild.GetPixel(Neun.X + 25, Neun.Y).ToArgb())
+        Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(Neun.X + 35, Neun.Y).ToArgb())
+    End Sub
+
     ''' <summary>Asserts that only task i changed, by Schritt.</summary>
     Sub Nur_geändert(ByVal Vorher() As Double, ByVal Nachher() As Double, ByVal i As Integer, ByVal Schritt As Double)
         For k = 0 To Vorher.Length - 1

@@ -166,10 +166,7 @@ Public Class StufenHoerenTests
                       Dim Auswertung = Formulare.Stufen_hören_Auswerten
                       Auswertung.Show()
                       Dim Bild = Zeichnung(Auswertung)
-                      Assert.Equal(Color.GreenYellow.ToArgb(), Bild.GetPixel(225, 95).ToArgb())
-                      Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(215, 95).ToArgb())
-                      Assert.Equal(Color.Red.ToArgb(), Bild.GetPixel(660, 155).ToArgb())
-                      Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(670, 155).ToArgb())
+                      Balken_prüfen(Bild, New Point(260, 95), New Point(636, 155))
                       Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 35).ToArgb())
                   End Sub)
     End Sub

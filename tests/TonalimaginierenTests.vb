@@ -159,23 +159,20 @@ Public Class TonalimaginierenTests
     <Fact>
     Sub Die_Auswertung_zeichnet_jeden_Balken_neben_seine_Aufgabe()
         Ausführen(Sub()
-                      XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(4).<Level>.Value = "4"
+                      XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(23).<Level>.Value = "4"
                       XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(33).<Level>.Value = "9"
                       Dim Menü = Formulare.Tonalimaginieren
                       Menü.Show()
                       Beim_Zeigen(Of Tonalimaginieren_auswerten)(
                           Sub(Auswertung)
-                              Dim Zeile = Auswertung.Label5.Top + Auswertung.Label5.Height \ 2
-                              Dim Null = Auswertung.Label5.Left + 270
+                              ' Tasks 24 and 34 stand in the two columns of the second page, at the places
+                              ' of tasks 5 and 15 on the first page, which stay at Level 6.
+                              Dim Vier = New Point(Auswertung.Label24.Left + 270, Auswertung.Label24.Top + Auswertung.Label24.Height \ 2)
+                              Dim Neun = New Point(Auswertung.Label34.Left + 270, Auswertung.Label34.Top + Auswertung.Label34.Height \ 2)
+                              Balken_prüfen(Zeichnung(Auswertung.TabPage2), Vier, Neun)
                               Dim Seite1 = Zeichnung(Auswertung.TabPage1)
-                              Assert.Equal(Color.GreenYellow.ToArgb(), Seite1.GetPixel(Null - 35, Zeile).ToArgb())
-                              Assert.NotEqual(Color.GreenYellow.ToArgb(), Seite1.GetPixel(Null - 45, Zeile).ToArgb())
-                              Assert.NotEqual(Color.Red.ToArgb(), Seite1.GetPixel(Auswertung.Label34.Left + 295, Auswertung.Label34.Top + 8).ToArgb())
-                              Dim Seite2 = Zeichnung(Auswertung.TabPage2)
-                              Zeile = Auswertung.Label34.Top + Auswertung.Label34.Height \ 2
-                              Null = Auswertung.Label34.Left + 270
-                              Assert.Equal(Color.Red.ToArgb(), Seite2.GetPixel(Null + 25, Zeile).ToArgb())
-                              Assert.NotEqual(Color.Red.ToArgb(), Seite2.GetPixel(Null + 35, Zeile).ToArgb())
+                              Assert.NotEqual(Color.GreenYellow.ToArgb(), Seite1.GetPixel(Vier.X - 35, Vier.Y).ToArgb())
+                              Assert.NotEqual(Color.Red.ToArgb(), Seite1.GetPixel(Neun.X + 25, Neun.Y).ToArgb())
                               Assert.Equal("Molldreiklang erste Umkehrung abwärts", Auswertung.Label34.Text)
                           End Sub)
                       Menü.AuswertungToolStripMenuItem1.PerformClick()

@@ -184,19 +184,13 @@ Public Class VierklaengeTests
     Sub Die_Auswertung_zeichnet_jeden_Balken_neben_seine_Aufgabe()
         Ausführen(Sub()
                       XDoc_Vierklänge.<Vierklängedaten>.<Aufgaben>.<Aufgabe>(29).<Level>.Value = "4"
-                      XDoc_Vierklänge.<Vierklängedaten>.<Aufgaben>.<Aufgabe>(79).<Level>.Value = "9"
+                      XDoc_Vierklänge.<Vierklängedaten>.<Aufgaben>.<Aufgabe>(39).<Level>.Value = "9"
                       Dim Auswertung = Formulare.Vierklänge_auswerten
                       Auswertung.Show()
-                      Dim Seite2 = Zeichnung(Auswertung.TabPage2)
-                      Dim Zeile = Auswertung.Label30.Top + Auswertung.Label30.Height \ 2
-                      Dim Null = Auswertung.Label30.Left + 270
-                      Assert.Equal(Color.GreenYellow.ToArgb(), Seite2.GetPixel(Null - 35, Zeile).ToArgb())
-                      Assert.NotEqual(Color.GreenYellow.ToArgb(), Seite2.GetPixel(Null - 45, Zeile).ToArgb())
-                      Dim Seite4 = Zeichnung(Auswertung.TabPage4)
-                      Zeile = Auswertung.Label80.Top + Auswertung.Label80.Height \ 2
-                      Null = Auswertung.Label80.Left + 270
-                      Assert.Equal(Color.Red.ToArgb(), Seite4.GetPixel(Null + 25, Zeile).ToArgb())
-                      Assert.NotEqual(Color.Red.ToArgb(), Seite4.GetPixel(Null + 35, Zeile).ToArgb())
+                      ' Tasks 30 and 40 stand in the two columns of the second page; each bar beside its label.
+                      Balken_prüfen(Zeichnung(Auswertung.TabPage2),
+                                    New Point(Auswertung.Label30.Left + 270, Auswertung.Label30.Top + Auswertung.Label30.Height \ 2),
+                                    New Point(Auswertung.Label40.Left + 270, Auswertung.Label40.Top + Auswertung.Label40.Height \ 2))
                       Assert.NotEqual(Color.Red.ToArgb(), Zeichnung(Auswertung.TabPage1).GetPixel(Auswertung.Label1.Left + 280, Auswertung.Label1.Top + 10).ToArgb())
                       Auswertung.Button1.PerformClick()
                       Assert.False(Auswertung.Visible)
