@@ -135,7 +135,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(640, 336)
+        Me.TabControl1.Size = New System.Drawing.Size(720, 336)
         Me.TabControl1.TabIndex = 1
         '
         'TabPage1
@@ -167,7 +167,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(632, 310)
+        Me.TabPage1.Size = New System.Drawing.Size(712, 310)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "Septakkorde aufwärts"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -196,7 +196,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage2.Size = New System.Drawing.Size(632, 310)
+        Me.TabPage2.Size = New System.Drawing.Size(712, 310)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "weitere Vierklänge aufwärts"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -226,7 +226,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage3.Size = New System.Drawing.Size(632, 310)
+        Me.TabPage3.Size = New System.Drawing.Size(712, 310)
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "Septakkorde abwärts"
         Me.TabPage3.UseVisualStyleBackColor = True
@@ -253,7 +253,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage4.Size = New System.Drawing.Size(632, 310)
+        Me.TabPage4.Size = New System.Drawing.Size(712, 310)
         Me.TabPage4.TabIndex = 3
         Me.TabPage4.Text = "weitere Vierklänge abwärts"
         Me.TabPage4.UseVisualStyleBackColor = True
@@ -265,7 +265,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPageDurchgänge.Location = New System.Drawing.Point(4, 22)
         Me.TabPageDurchgänge.Name = "TabPageDurchgänge"
         Me.TabPageDurchgänge.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPageDurchgänge.Size = New System.Drawing.Size(632, 310)
+        Me.TabPageDurchgänge.Size = New System.Drawing.Size(712, 310)
         Me.TabPageDurchgänge.TabIndex = 4
         Me.TabPageDurchgänge.Text = "Durchgänge"
         Me.TabPageDurchgänge.UseVisualStyleBackColor = True
@@ -277,7 +277,7 @@ Partial Class Vierklänge_singen_Optionen
         Me.TabPageRücksetzen.Location = New System.Drawing.Point(4, 22)
         Me.TabPageRücksetzen.Name = "TabPageRücksetzen"
         Me.TabPageRücksetzen.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPageRücksetzen.Size = New System.Drawing.Size(632, 310)
+        Me.TabPageRücksetzen.Size = New System.Drawing.Size(712, 310)
         Me.TabPageRücksetzen.TabIndex = 5
         Me.TabPageRücksetzen.Text = "Rücksetzen"
         Me.TabPageRücksetzen.UseVisualStyleBackColor = True
@@ -1119,7 +1119,7 @@ Partial Class Vierklänge_singen_Optionen
         'cmdOptspeichern
         '
         Me.cmdOptspeichern.DialogResult = System.Windows.Forms.DialogResult.Yes
-        Me.cmdOptspeichern.Location = New System.Drawing.Point(282, 345)
+        Me.cmdOptspeichern.Location = New System.Drawing.Point(322, 345)
         Me.cmdOptspeichern.Name = "cmdOptspeichern"
         Me.cmdOptspeichern.Size = New System.Drawing.Size(75, 23)
         Me.cmdOptspeichern.TabIndex = 2
@@ -1130,7 +1130,7 @@ Partial Class Vierklänge_singen_Optionen
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(640, 380)
+        Me.ClientSize = New System.Drawing.Size(720, 380)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.cmdOptspeichern)
         Me.Name = "Vierklänge_singen_Optionen"
