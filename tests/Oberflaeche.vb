@@ -11,7 +11,6 @@ Imports System.Threading
 Friend Module Oberfläche
     Private ReadOnly Aufträge As New BlockingCollection(Of Action)
     Private ReadOnly Arbeitsordner As String = Starten()
-    Public Ausgabe As New StringWriter
     Private ReadOnly Wartende As New List(Of EventHandler)
 
     ''' <summary>The program's default form instances (My.Forms) of the UI thread.</summary>
@@ -24,6 +23,8 @@ Friend Module Oberfläche
     Private Function Starten() As String
         Dim Ordner As String = Path.Combine(Path.GetTempPath(), "Stufensingen2-Tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Ordner)
+        ' The files must be there before Frische_Daten runs: the modules it touches load their file
+        ' in their type initializer, which Mono may run as soon as that method is compiled.
         For Each Datei In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.xml")
             File.Copy(Datei, Path.Combine(Ordner, Path.GetFileName(Datei)))
         Next
@@ -49,7 +50,7 @@ Friend Module Oberfläche
         Aufträge.Add(Sub()
                          Frische_Daten()
                          Dim Alt = Console.Out
-                         Console.SetOut(Ausgabe)
+                         Console.SetOut(TextWriter.Null)
                          Try
                              Schritt()
                          Catch ex As Exception
