@@ -200,6 +200,7 @@ Public Class Dreiklänge_singen
 
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         Dreiklänge_singen_Optionen.ShowDialog()
+        Aufgabenauslesen_Dreiklänge()
     End Sub
 
 End Class

@@ -111,6 +111,7 @@ Partial Public Class Intervalle_singen
 
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         OptionenIntervall.ShowDialog()
+        Aufgabenauslesen()
         Durchgangszahl_bestimmen()
     End Sub
 

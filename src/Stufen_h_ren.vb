@@ -336,6 +336,8 @@ Public Class Stufen_hören
 
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         Hören_Stufen_Optionen.ShowDialog()
+        Duraufgaben_Stufenhören_auslesen()
+        Mollaufgaben_Stufenhören_auslesen()
     End Sub
 
     Private Sub cmdGeschlechtswahl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGeschlechtswahl.Click

@@ -218,6 +218,8 @@ Public Class Stufensingen2
 
     Private Sub OptionenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         formoptionenstufen.ShowDialog()
+        Duraufgaben_auslesen()
+        Mollaufgaben_auslesen()
     End Sub
 
     Private Sub cmdGeschlechtswahl_Click(sender As System.Object, e As System.EventArgs) Handles cmdGeschlechtswahl.Click

@@ -13,6 +13,10 @@ Public Class Trainingslager_Stufen
     ''' </summary>
     Dim DurchgangszahlDur As Integer
     Dim DurchgangszahlMoll As Integer
+    ''' <summary>
+    ''' The mode of Stufen singen when this window opened; it is given back on close.
+    ''' </summary>
+    Dim Geschlechtsmarker_beim_Öffnen As String
 
     Private Sub Play_Kadenz()
         ' The file name depends on Geschlechtsmarker and Grundton. That is why every caller sets
@@ -143,6 +147,7 @@ Public Class Trainingslager_Stufen
         ' Runs on every way of closing, the Ende buttons and the window's close box alike, so
         ' progress is saved once per close.
         XML_Speichern_Stufen()
+        Geschlechtsmarker = Geschlechtsmarker_beim_Öffnen
     End Sub
 
     Private Sub Trainingslager_Stufen_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -157,6 +162,7 @@ Public Class Trainingslager_Stufen
         DurchgangszahlTraining_bestimmen_Stufen()
         DurchgangszahlDur = -1
         DurchgangszahlMoll = -1
+        Geschlechtsmarker_beim_Öffnen = Geschlechtsmarker
         ' The incoming Geschlechtsmarker decides which tab opens first. Any value other than "Dur"
         ' selects the minor tab.
         If Geschlechtsmarker = "Dur" Then

@@ -104,8 +104,10 @@ Public Class DreiklaengeTests
                       Assert.Equal({13}, Datei.Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Datei.Descendants("Durchgang").First().Value)
                       Assert.All(Levels("Dreiklang.xml"), Sub(l) Assert.Equal(6.0, l))
+                      Nur_die_Aufgabe_und_der_Rücksetzer_gelten(AddressOf Übung.cmdAufgaben_Dreiklänge.PerformClick, Übung.lblAufgabe, "Übermäßiger Dreiklang abwärts", AddressOf Übung.Cmdgut.PerformClick, "Dreiklang.xml", 13)
                       Übung.Close()
 
+                      ' The round count applies when the exercise is opened next.
                       Übung = Formulare.Dreiklänge_singen
                       Übung.Show()
                       Dim Zyklusenden = 0

@@ -98,12 +98,9 @@ Public Class IntervalleTests
                       Assert.Equal(1, Optionen.Count(Function(o) o = "True"))
                       Assert.Equal("True", Optionen(18))
                       Assert.Equal("2", Daten("intervalle.xml").Descendants("Durchgang").First().Value)
-                      Übung.Close()
 
-                      ' The exercise reads the options when it opens: only the switched-on task is
+                      ' The open exercise takes the saved options: only the switched-on task is
                       ' drawn, and the cycle ends after the set count (the first after 2 + 1 ratings).
-                      Übung = Formulare.Intervalle_singen
-                      Übung.Show()
                       Dim Zyklusenden = 0
                       For Runde = 1 To 5
                           Übung.cmdKadenzspielen.PerformClick()
@@ -126,6 +123,11 @@ Public Class IntervalleTests
                                                         End Sub)
                       Übung.OptionenToolStripMenuItem.PerformClick()
                       Assert.All(Levels("intervalle.xml"), Sub(l) Assert.Equal(6.0, l))
+                      ' The next + keeps the reset of all other tasks.
+                      Übung.cmdKadenzspielen.PerformClick()
+                      Dim i = Array.IndexOf(Textaufgabe, Übung.lblAufgabe.Text)
+                      Übung.Cmdgut.PerformClick()
+                      Nur_geändert(Enumerable.Repeat(6.0, 24).ToArray(), Levels("intervalle.xml"), i, -0.1)
                       Übung.Close()
                   End Sub)
     End Sub

@@ -166,6 +166,19 @@ Friend Module Oberfläche
         Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(Neun.X + 35, Neun.Y).ToArgb())
     End Sub
 
+    ''' <summary>
+    ''' After options were saved (one task on, all Levels reset) while the exercise stays open:
+    ''' asserts that Aufgabe draws only that task and that + lowers it alone from the reset Levels.
+    ''' </summary>
+    Sub Nur_die_Aufgabe_und_der_Rücksetzer_gelten(ByVal Aufgabe As Action, ByVal Anzeige As Label, ByVal Text As String, ByVal Gut As Action, ByVal Datei As String, ByVal i As Integer)
+        For Runde = 1 To 5
+            Aufgabe()
+            Assert.Equal(Text, Anzeige.Text)
+        Next
+        Gut()
+        Nur_geändert(Levels(Datei).Select(Function(l) 6.0).ToArray(), Levels(Datei), i, -0.1)
+    End Sub
+
     ''' <summary>Asserts that only task i changed, by Schritt.</summary>
     Sub Nur_geändert(ByVal Vorher() As Double, ByVal Nachher() As Double, ByVal i As Integer, ByVal Schritt As Double)
         For k = 0 To Vorher.Length - 1

@@ -90,6 +90,11 @@ Public Class StufenHoerenTests
                       Assert.Equal({2}, Daten("Hoere_stufen.xml").Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Daten("Hoere_stufen.xml").Descendants("Durchgang").First().Value)
                       Assert.All(Levels("Hoere_stufen.xml"), Sub(l) Assert.Equal(6.0, l))
+                      Beim_Zeigen(Of Zyklus_ende)(Sub(z) Return)
+                      Nur_die_Aufgabe_und_der_Rücksetzer_gelten(Sub()
+                                                                    Übung.cmdaufgabe.PerformClick()
+                                                                    Übung.cmdKadenzwaehlen.PerformClick()
+                                                                End Sub, Übung.lblAufgabe, "hochalterierte zweite Stufe", AddressOf Übung.Cmdgut.PerformClick, "Hoere_stufen.xml", 2)
                       Übung.Close()
 
                       ' Stufen hören ends its cycle after the set count of ratings.

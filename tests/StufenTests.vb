@@ -56,6 +56,36 @@ Public Class StufenTests
     End Sub
 
     <Fact>
+    Sub Das_Trainingslager_lässt_der_Übung_ihr_Tongeschlecht()
+        Ausführen(Sub()
+                      For k = 0 To 9
+                          If k <> 5 Then XDoc_Stufen.<Intervalldaten>.<Aufgaben>.<Dur>.<Aufgabe>(k).<Option>.Value = "False"
+                      Next
+                      Dim Übung = Formulare.Stufensingen2
+                      Übung.Show()
+                      Übung.cmdaufgabe.PerformClick()
+                      Assert.Equal("hochalterierte vierte Stufe", Übung.lblAufgabe.Text)
+                      ' Two handlers, so that a second opening of the trainer is counted, not waited on.
+                      Dim Geöffnet = 0
+                      For Mal = 1 To 2
+                          Beim_Zeigen(Of Trainingslager_Stufen)(Sub(t)
+                                                                    Geöffnet += 1
+                                                                    t.TabControl1.SelectedTab = t.TabPageMoll
+                                                                    t.cmdTonartMoll.PerformClick()
+                                                                    t.cmdEndeMoll.PerformClick()
+                                                                End Sub)
+                      Next
+                      Dim Vorher = Levels("stufen.xml")
+                      Übung.cmdschlecht.PerformClick()
+                      Assert.Equal(1, Geöffnet)
+                      Nur_geändert(Vorher, Levels("stufen.xml"), 5, 0.2)
+                      Assert.Equal("hochalterierte vierte Stufe", Übung.lblAufgabe.Text)
+                      Übung.cmdKadenzspielen.PerformClick()
+                      Assert.StartsWith("Dur__", Übung.AxWindowsMediaPlayer1.URL)
+                  End Sub)
+    End Sub
+
+    <Fact>
     Sub Plus_senkt_nicht_unter_1_und_Minus_hebt_nicht_über_16()
         Ausführen(Sub()
                       For k = 1 To 9
@@ -97,6 +127,7 @@ Public Class StufenTests
                       Assert.Equal({7, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19}, Daten("stufen.xml").Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Daten("stufen.xml").Descendants("Durchgang").First().Value)
                       Assert.All(Levels("stufen.xml"), Sub(l) Assert.Equal(6.0, l))
+                      Nur_die_Aufgabe_und_der_Rücksetzer_gelten(AddressOf Übung.cmdaufgabe.PerformClick, Übung.lblAufgabe, "sechste Stufe", AddressOf Übung.Cmdgut.PerformClick, "stufen.xml", 7)
                       Übung.Close()
 
                       Übung = Formulare.Stufensingen2
