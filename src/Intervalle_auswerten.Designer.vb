@@ -290,7 +290,7 @@ Partial Class Intervalle_auswerten
         'Intervalle_auswerten
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 16.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.ClientSize = New System.Drawing.Size(760, 417)
         Me.Controls.Add(Me.Label_ksek_auf)

@@ -260,7 +260,7 @@ Partial Class Stufen_hören_Auswerten
         'Stufen_hören_Auswerten
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.ClientSize = New System.Drawing.Size(760, 417)
         Me.Controls.Add(Me.Label1)

@@ -76,7 +76,7 @@ Partial Class Tonalimaginieren_auswerten
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(800, 365)
+        Me.TabControl1.Size = New System.Drawing.Size(900, 365)
         Me.TabControl1.TabIndex = 1
         '
         'TabPage1
@@ -103,7 +103,7 @@ Partial Class Tonalimaginieren_auswerten
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(792, 339)
+        Me.TabPage1.Size = New System.Drawing.Size(892, 339)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "aufwärts"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -132,7 +132,7 @@ Partial Class Tonalimaginieren_auswerten
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage2.Size = New System.Drawing.Size(792, 339)
+        Me.TabPage2.Size = New System.Drawing.Size(892, 339)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "abwärts"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -519,7 +519,7 @@ Partial Class Tonalimaginieren_auswerten
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(362, 370)
+        Me.Button1.Location = New System.Drawing.Point(412, 370)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 2
@@ -530,7 +530,7 @@ Partial Class Tonalimaginieren_auswerten
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 400)
+        Me.ClientSize = New System.Drawing.Size(900, 400)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Button1)
         Me.Name = "Tonalimaginieren_auswerten"

@@ -162,13 +162,12 @@ Public Class DreiklaengeTests
     <Fact>
     Sub Die_Auswertung_zeichnet_die_Balken_nach_den_Levels_der_Datei()
         Ausführen(Sub()
-                      XDoc_Dreiklänge.<Dreiklangdaten>.<Aufgaben>.<Aufgabe>(2).<Level>.Value = "4"
-                      XDoc_Dreiklänge.<Dreiklangdaten>.<Aufgaben>.<Aufgabe>(14).<Level>.Value = "9"
+                      XDoc_Dreiklänge.<Dreiklangdaten>.<Aufgaben>.<Aufgabe>(8).<Level>.Value = "4"
+                      XDoc_Dreiklänge.<Dreiklangdaten>.<Aufgaben>.<Aufgabe>(19).<Level>.Value = "9"
                       Dim Auswertung = Formulare.Dreiklänge_auswerten
                       Auswertung.Show()
-                      Dim Bild = Zeichnung(Auswertung)
-                      Balken_prüfen(Bild, New Point(260, 105), New Point(636, 165))
-                      Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 45).ToArgb())
+                      Balken_prüfen(Auswertung, Auswertung.Label_Moll_2UK_auf, Auswertung.Label_ver_2UK_ab)
+                      Assert.NotEqual(Color.Red.ToArgb(), Zeichnung(Auswertung).GetPixel(270, 45).ToArgb())
                   End Sub)
     End Sub
 End Class

@@ -175,13 +175,12 @@ Public Class IntervalleAuswertungTests
     <Fact>
     Sub Die_Balken_folgen_den_Levels_der_Datei()
         Ausführen(Sub()
-                      XDoc1.<Intervalldaten>.<Aufgaben>.<Aufgabe>(2).<Level>.Value = "4"
-                      XDoc1.<Intervalldaten>.<Aufgaben>.<Aufgabe>(14).<Level>.Value = "9"
+                      XDoc1.<Intervalldaten>.<Aufgaben>.<Aufgabe>(9).<Level>.Value = "4"
+                      XDoc1.<Intervalldaten>.<Aufgaben>.<Aufgabe>(22).<Level>.Value = "9"
                       Dim Auswertung = Formulare.Intervalle_auswerten
                       Auswertung.Show()
+                      Balken_prüfen(Auswertung, Auswertung.Label_ksep_auf, Auswertung.Label_gsep_ab)
                       Dim Bild = Zeichnung(Auswertung)
-                      ' kleine Terz aufwärts and abwärts stand in row 2 of the left and the right column.
-                      Balken_prüfen(Bild, New Point(260, 80), New Point(636, 80))
                       ' Level 6 draws no bar.
                       Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(250, 50).ToArgb())
                       Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 50).ToArgb())

@@ -156,15 +156,33 @@ Friend Module Oberfläche
     End Function
 
     ''' <summary>
-    ''' Asserts the bars on the scale of the evaluations: a task at Level 4 ends green 40 px left of
-    ''' its zero line, one at Level 9 red 30 px right of its zero line (points: zero line and row).
+    ''' Asserts the bars on the scale of the evaluations, beside the labels of the shown surface: the
+    ''' task of Vier, at Level 4, ends green 40 px left of its zero line, the one of Neun, at Level 9,
+    ''' red 30 px right of it.
     ''' </summary>
-    Sub Balken_prüfen(ByVal Bild As Bitmap, ByVal Vier As Point, ByVal Neun As Point)
-        Assert.Equal(Color.GreenYellow.ToArgb(), Bild.GetPixel(Vier.X - 35, Vier.Y).ToArgb())
-        Assert.NotEqual(Color.GreenYellow.ToArgb(), Bild.GetPixel(Vier.X - 45, Vier.Y).ToArgb())
-        Assert.Equal(Color.Red.ToArgb(), Bild.GetPixel(Neun.X + 25, Neun.Y).ToArgb())
-        Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(Neun.X + 35, Neun.Y).ToArgb())
+    Sub Balken_prüfen(ByVal Fläche As Control, ByVal Vier As Control, ByVal Neun As Control)
+        Balken_prüfen(Fläche, Vier, Color.GreenYellow, -40)
+        Balken_prüfen(Fläche, Neun, Color.Red, 30)
     End Sub
+
+    ''' <summary>
+    ''' Asserts a bar Länge px long (negative: to the left) in Farbe from the zero line, the first one
+    ''' right of the label, on the label's row, inside the surface and clear of every label; returns
+    ''' the zero line's x.
+    ''' </summary>
+    Function Balken_prüfen(ByVal Fläche As Control, ByVal Beschriftung As Control, ByVal Farbe As Color, ByVal Länge As Integer) As Integer
+        Dim Bild = Zeichnung(Fläche)
+        Dim y = Beschriftung.Top + Beschriftung.Height \ 2
+        Dim Null = Enumerable.Range(Beschriftung.Right, Bild.Width - Beschriftung.Right).First(Function(x) Bild.GetPixel(x, y).ToArgb() = Color.DarkSlateGray.ToArgb())
+        Dim Ende = Null + Länge
+        Assert.Equal(Farbe.ToArgb(), Bild.GetPixel(Ende - 5 * Math.Sign(Länge), y - 4).ToArgb())
+        Assert.Equal(Farbe.ToArgb(), Bild.GetPixel(Ende - 5 * Math.Sign(Länge), y + 4).ToArgb())
+        Assert.NotEqual(Farbe.ToArgb(), Bild.GetPixel(Ende + 5 * Math.Sign(Länge), y).ToArgb())
+        Dim Balken = Rectangle.FromLTRB(Math.Min(Null, Ende), y - 10, Math.Max(Null, Ende) + 1, y + 10)
+        Assert.InRange(Balken.Right, 0, Fläche.ClientSize.Width)
+        Assert.DoesNotContain(Fläche.Controls.OfType(Of Label)(), Function(l) l.Bounds.IntersectsWith(Balken))
+        Return Null
+    End Function
 
     ''' <summary>
     ''' After options were saved (one task on, all Levels reset) while the exercise stays open:

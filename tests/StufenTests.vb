@@ -194,13 +194,12 @@ Public Class StufenTests
     <Fact>
     Sub Die_Auswertung_zeichnet_die_Balken_nach_den_Levels_der_Datei()
         Ausführen(Sub()
-                      XDoc_Stufen.<Intervalldaten>.<Aufgaben>.<Dur>.<Aufgabe>(2).<Level>.Value = "4"
-                      XDoc_Stufen.<Intervalldaten>.<Aufgaben>.<Moll>.<Aufgabe>(4).<Level>.Value = "9"
+                      XDoc_Stufen.<Intervalldaten>.<Aufgaben>.<Dur>.<Aufgabe>(9).<Level>.Value = "4"
+                      XDoc_Stufen.<Intervalldaten>.<Aufgaben>.<Moll>.<Aufgabe>(9).<Level>.Value = "9"
                       Dim Auswertung = Formulare.Höre_Stufen_auswerten
                       Auswertung.Show()
-                      Dim Bild = Zeichnung(Auswertung)
-                      Balken_prüfen(Bild, New Point(260, 95), New Point(636, 155))
-                      Assert.NotEqual(Color.Red.ToArgb(), Bild.GetPixel(270, 35).ToArgb())
+                      Balken_prüfen(Auswertung, Auswertung.Label_d7, Auswertung.Label_m7ha)
+                      Assert.NotEqual(Color.Red.ToArgb(), Zeichnung(Auswertung).GetPixel(270, 35).ToArgb())
                   End Sub)
     End Sub
 End Class

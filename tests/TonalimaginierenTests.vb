@@ -161,18 +161,22 @@ Public Class TonalimaginierenTests
         Ausführen(Sub()
                       XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(23).<Level>.Value = "4"
                       XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(33).<Level>.Value = "9"
+                      XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(17).<Level>.Value = "1"
+                      XDoc_Tonalimaginieren.<Tonalimaginierendaten>.<Aufgaben>.<Aufgabe>(37).<Level>.Value = "16"
                       Dim Menü = Formulare.Tonalimaginieren
                       Menü.Show()
                       Beim_Zeigen(Of Tonalimaginieren_auswerten)(
                           Sub(Auswertung)
                               ' Tasks 24 and 34 stand in the two columns of the second page, at the places
                               ' of tasks 5 and 15 on the first page, which stay at Level 6.
-                              Dim Vier = New Point(Auswertung.Label24.Left + 270, Auswertung.Label24.Top + Auswertung.Label24.Height \ 2)
-                              Dim Neun = New Point(Auswertung.Label34.Left + 270, Auswertung.Label34.Top + Auswertung.Label34.Height \ 2)
-                              Balken_prüfen(Zeichnung(Auswertung.TabPage2), Vier, Neun)
+                              Dim Vier = Balken_prüfen(Auswertung.TabPage2, Auswertung.Label24, Color.GreenYellow, -40)
+                              Dim Neun = Balken_prüfen(Auswertung.TabPage2, Auswertung.Label34, Color.Red, 30)
                               Dim Seite1 = Zeichnung(Auswertung.TabPage1)
-                              Assert.NotEqual(Color.GreenYellow.ToArgb(), Seite1.GetPixel(Vier.X - 35, Vier.Y).ToArgb())
-                              Assert.NotEqual(Color.Red.ToArgb(), Seite1.GetPixel(Neun.X + 25, Neun.Y).ToArgb())
+                              Assert.NotEqual(Color.GreenYellow.ToArgb(), Seite1.GetPixel(Vier - 35, Auswertung.Label5.Top + 8).ToArgb())
+                              Assert.NotEqual(Color.Red.ToArgb(), Seite1.GetPixel(Neun + 25, Auswertung.Label15.Top + 8).ToArgb())
+                              ' The longest texts, at the foot of the right column, leave room for full bars.
+                              Balken_prüfen(Auswertung.TabPage1, Auswertung.Label18, Color.GreenYellow, -100)
+                              Balken_prüfen(Auswertung.TabPage2, Auswertung.Label38, Color.Red, 100)
                               Assert.Equal("Molldreiklang erste Umkehrung abwärts", Auswertung.Label34.Text)
                           End Sub)
                       Menü.AuswertungToolStripMenuItem1.PerformClick()

@@ -188,9 +188,7 @@ Public Class VierklaengeTests
                       Dim Auswertung = Formulare.Vierklänge_auswerten
                       Auswertung.Show()
                       ' Tasks 30 and 40 stand in the two columns of the second page; each bar beside its label.
-                      Balken_prüfen(Zeichnung(Auswertung.TabPage2),
-                                    New Point(Auswertung.Label30.Left + 270, Auswertung.Label30.Top + Auswertung.Label30.Height \ 2),
-                                    New Point(Auswertung.Label40.Left + 270, Auswertung.Label40.Top + Auswertung.Label40.Height \ 2))
+                      Balken_prüfen(Auswertung.TabPage2, Auswertung.Label30, Auswertung.Label40)
                       Assert.NotEqual(Color.Red.ToArgb(), Zeichnung(Auswertung.TabPage1).GetPixel(Auswertung.Label1.Left + 280, Auswertung.Label1.Top + 10).ToArgb())
                       Auswertung.Button1.PerformClick()
                       Assert.False(Auswertung.Visible)
