@@ -90,6 +90,7 @@ Public Class StufenHoerenTests
                       Assert.Equal({2}, Daten("Hoere_stufen.xml").Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Daten("Hoere_stufen.xml").Descendants("Durchgang").First().Value)
                       Assert.All(Levels("Hoere_stufen.xml"), Sub(l) Assert.Equal(6.0, l))
+                      ' The + below is the second rating, which ends a cycle of 2.
                       Beim_Zeigen(Of Zyklus_ende)(Sub(z) Return)
                       Nur_die_Aufgabe_und_der_Rücksetzer_gelten(Sub()
                                                                     Übung.cmdaufgabe.PerformClick()
