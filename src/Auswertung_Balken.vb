@@ -13,15 +13,17 @@ Module Auswertung_Balken
             Dim Spalte = Seite.Parent.Controls.Cast(Of Control)().SelectMany(Function(s) s.Controls.Cast(Of Control)()).Where(Function(l) l.Left = Beschriftung.Left)
             Dim Mitte As Integer = Math.Max(Beschriftung.Left + 270, Spalte.Max(Function(l) l.Right) + 110)
             Dim y As Integer = Beschriftung.Top + Beschriftung.Height \ 2
-            If Level(x) < 6 Then
-                'zeichnen nach links
-                Grafik.DrawLine(New Pen(Color.GreenYellow, 20), Mitte - 1, y, Mitte - 1 + 20 * (Level(x) - 6), y)
-            Else
-                'zeichnen nach rechts
-                Grafik.DrawLine(New Pen(Color.Red, 20), Mitte + 1, y, Mitte + 1 + 10 * (Level(x) - 6), y)
-            End If
-            'Grundlinie
-            Grafik.DrawLine(New Pen(Color.DarkSlateGray, 2), Mitte, y - 15, Mitte, y + 15)
+            Using Grün As New Pen(Color.GreenYellow, 20), Rot As New Pen(Color.Red, 20), Grau As New Pen(Color.DarkSlateGray, 2)
+                If Level(x) < 6 Then
+                    'zeichnen nach links
+                    Grafik.DrawLine(Grün, Mitte - 1, y, Mitte - 1 + 20 * (Level(x) - 6), y)
+                Else
+                    'zeichnen nach rechts
+                    Grafik.DrawLine(Rot, Mitte + 1, y, Mitte + 1 + 10 * (Level(x) - 6), y)
+                End If
+                'Grundlinie
+                Grafik.DrawLine(Grau, Mitte, y - 15, Mitte, y + 15)
+            End Using
         Next
     End Sub
 End Module

@@ -1,6 +1,6 @@
 Public Class Dreiklänge_singen
 
-    Dim Stoppzahl As Integer
+    Dim Stoppzahl As Integer = 1
 
     Private Sub Dreiklänge_singen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Randomize()
@@ -121,8 +121,8 @@ Public Class Dreiklänge_singen
         Loop Until i > 19
 
         Stoppzahl = Stoppzahl + 1
-        ' Stoppzahl starts at 0, so the first cycle ends after Durchgangszahl + 1 ratings. After
-        ' the reset to 1, later cycles end after Durchgangszahl ratings.
+        ' Stoppzahl starts at 1 and is reset to 1, so every cycle ends after Durchgangszahl
+        ' ratings.
         If Stoppzahl >= Durchgangszahl_Dreiklänge + 1 Then
             Zyklus_ende.ShowDialog()
             Stoppzahl = 1
@@ -201,6 +201,7 @@ Public Class Dreiklänge_singen
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         Dreiklänge_singen_Optionen.ShowDialog()
         Aufgabenauslesen_Dreiklänge()
+        Durchgangszahl_bestimmen_Dreiklänge()
     End Sub
 
 End Class

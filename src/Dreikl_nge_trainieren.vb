@@ -19,8 +19,8 @@ Public Class Dreiklänge_trainieren
         ' shows Zyklus_ende. No new tone files are set then, so the buttons replay the last triad.
         If Durchgang >= DurchgangszahlTraining_Dreiklänge + 1 Then
             Zyklus_ende.ShowDialog()
-            ' Resetting to 1, not 0, means the next call counts as round 2.
-            Durchgang = 1
+            ' Resetting to 0 lets the next cycle build its full count of tasks again.
+            Durchgang = 0
         Else
             ' A negative Distanz_2 is the falling case: the fifth tone lies below the root. The
             ' lower bound is raised so that Grundton + Distanz_2 never drops below Tiefton.

@@ -123,7 +123,7 @@ Partial Public Class Vierklänge_trainieren
         ' of the last task stay in place. ShowDialog blocks until the dialog is closed.
         If p >= DurchgangszahlTraining_Vierklänge + 1 Then
             Zyklus_ende.ShowDialog()
-            p = 1
+            p = 0
         Else
 
             'Wenn bevor bei play-button kein Radiobutton gecklickt wurde, erscheint folgende Msg:

@@ -33,6 +33,7 @@ Public Class Höre_Stufen_auswerten
                 formGraphics.DrawLine(myPen2, 261, CSng(35 + i * 30), CSng(261 + 10 * (Level_Stufen(i) - 6)), CSng(35 + i * 30))
             End If
             formGraphics.DrawLine(myPen3, 260, 25, 260, 315)
+            myPen1.Dispose() : myPen2.Dispose() : myPen3.Dispose()
         Next
 
         For i = 10 To 19
@@ -48,6 +49,7 @@ Public Class Höre_Stufen_auswerten
                 formGraphics.DrawLine(myPen2, 637, CSng(35 + (i - 10) * 30), CSng(637 + 10 * (Level_Stufen(i) - 6)), CSng(35 + (i - 10) * 30))
             End If
             formGraphics.DrawLine(myPen3, 636, 25, 636, 315)
+            myPen1.Dispose() : myPen2.Dispose() : myPen3.Dispose()
         Next
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,7 +1,6 @@
 Public Class Hören_Stufen_Trainieren
     ''' <summary>
-    ''' Semitone offset of the chosen degree from the key. Both tabs write it, so the last button
-    ''' checked on either tab decides the target tone for Dur and Moll alike.
+    ''' Semitone offset of the degree checked on the tab shown from the key.
     ''' </summary>
     Dim taginfo As Integer
     Dim Geschlechtsmarker As String
@@ -19,13 +18,12 @@ Public Class Hören_Stufen_Trainieren
 
     End Sub
     ''' <summary>
-    ''' Draws the key for a new task. Rnd() lies in [0,1), so Rnd()*11+1 lies in [1,12), and the
-    ''' Integer assignment rounds it to 1..12, with halves going to even. Keys 1 and 12 therefore
-    ''' get half the chance of the others. Example: 0.03 gives 1.33, so 1; 0.99 gives 11.89, so 12.
+    ''' Draws the key for a new task. Rnd() lies in [0,1), so Int(Rnd()*12) is 0..11, each as
+    ''' often, and the key is 1..12. Example: 0.03 gives 0, so 1; 0.99 gives 11, so 12.
     ''' </summary>
     Private Sub Grundtonbestimmen()
         ' die Bestimmung des Grundtones zufällig und erfolgt zwischen 1 und 12 
-        Grundton = Rnd() * 11 + 1 'zufällig
+        Grundton = Int(Rnd() * 12) + 1 'zufällig
     End Sub
 
     ''' <summary>
@@ -410,5 +408,10 @@ Public Class Hören_Stufen_Trainieren
         AxWindowsMediaPlayer1.URL = (Grundton + 11 + taginfo) & ".mp3"
 
         Timer1.Stop()
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        ' Each tab keeps its own checked degree, so taginfo follows the tab that is shown.
+        taginfo = TabControl1.SelectedTab.Controls.OfType(Of RadioButton)().First(Function(r) r.Checked).Tag
     End Sub
 End Class

@@ -46,6 +46,7 @@ Public Class Intervalle_auswerten
             End If
             'Grundlinie
             Balken1.DrawLine(AL_Balken1, 260, 10, 260, 360)
+            RectF_Balken1.Dispose() : BT_Balken1.Dispose() : AL_Balken1.Dispose()
         Next sA
 
         For Level_dis = 12 To 23
@@ -65,6 +66,7 @@ Public Class Intervalle_auswerten
 
             'Grundlinie
             Balken2.DrawLine(AL_Balken2, 636, 10, 636, 360)
+            RectF_Balken2.Dispose() : BT_Balken2.Dispose() : AL_Balken2.Dispose()
         Next Level_dis
 
     End Sub

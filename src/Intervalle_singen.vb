@@ -1,6 +1,6 @@
 Partial Public Class Intervalle_singen
 
-    Private Stoppzahl As Integer
+    Private Stoppzahl As Integer = 1
 
     Private Sub Intervalle_singen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Randomize()

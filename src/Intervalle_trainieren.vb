@@ -15,9 +15,9 @@ Public Class Intervalle_trainieren
         ' pair stays loaded.
         If c >= DurchgangszahlTraining + 1 Then
             Zyklus_ende.ShowDialog()
-            ' The counter restarts at 1, not 0, so this summary call already counts toward the
-            ' next cycle.
-            c = 1
+            ' The counter restarts at 0, as this summary call made no task, so the next cycle has
+            ' its full count of rounds.
+            c = 0
         Else
 
             ' taginfo is the selected interval in semitones: positive rises, negative falls, and

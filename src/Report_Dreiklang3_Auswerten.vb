@@ -45,6 +45,7 @@ Public Class Dreiklänge_auswerten
                 meineGrafik.DrawLine(roterStift, 261, 45 + x * 30, 261 + 10 * (Level(x) - 6), 45 + x * 30)
             End If
             meineGrafik.DrawLine(schwarzerStift, 260, 35, 260, 325)
+            grünerStift.Dispose() : roterStift.Dispose() : schwarzerStift.Dispose()
         Next x
 
         ' Same scale shifted 376 px right for the downward column; x-10 restarts rows at the top.
@@ -59,6 +60,7 @@ Public Class Dreiklänge_auswerten
                 meineGrafik.DrawLine(roterStift, 637, 45 + (x - 10) * 30, 637 + 10 * (Level(x) - 6), 45 + (x - 10) * 30)
             End If
             meineGrafik.DrawLine(schwarzerStift, 636, 35, 636, 325)
+            grünerStift.Dispose() : roterStift.Dispose() : schwarzerStift.Dispose()
 
         Next x
 

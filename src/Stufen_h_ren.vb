@@ -4,7 +4,7 @@ Public Class Stufen_hören
     Dim Stufenton As Integer
     Dim Aufgabentext As String
     Dim Endton_Stufenhoeren As Integer
-    Dim Stoppzahl As Integer
+    Dim Stoppzahl As Integer = 1
 
     Dim Eingangstext As String
 
@@ -75,7 +75,7 @@ Public Class Stufen_hören
 
     Private Sub Grundtonbestimmen()
         'Erzeugung des zufälligen Grundtons
-        Grundton = CInt(Rnd() * 11 + 1)
+        Grundton = CInt(Int(Rnd() * 12) + 1)
 
     End Sub
 
@@ -84,7 +84,7 @@ Public Class Stufen_hören
         'Ermittlung des Zufallszahl, die auf die einzelnen Aufgaben bezogen wir, Summe die die einzelnen Aufgabenwahr. entspricht.
         'Funktion zur Sicherung der Vielfalt der Abfrage mittels der Erhöhung der Anzahl der Leveleinheiten pro Aufgabe.
 
-        If Stoppzahl >= Durchgangszahl_Stufenhoeren Then
+        If Stoppzahl >= Durchgangszahl_Stufenhoeren + 1 Then
             ' ShowDialog blocks until the cycle-end dialog closes; Stoppzahl then restarts at 1.
             Zyklus_ende.ShowDialog()
             Textentscheidung()
@@ -144,14 +144,15 @@ Public Class Stufen_hören
             If lblAufgabe.Text = Eingangstext Then
                 Play_Kadenz()
                 Timer1.Start()
+                lblAufgabe.Text = ""
 
             Else
 
                 ' An empty label marks a running task; Button1_Click checks for it to replay the
-                ' cadence.
+                ' cadence. While Timer1 runs, a cadence is playing and its tick plays the degree.
                 lblAufgabe.Text = ""
 
-                Endton_spielen()
+                If Not Timer1.Enabled Then Endton_spielen()
 
             End If
 
@@ -175,6 +176,7 @@ Public Class Stufen_hören
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdaufgabe.Click
         If lblAufgabe.Text = "" Then
             Play_Kadenz()
+            Timer1.Start()
         End If
 
 
@@ -235,7 +237,7 @@ Public Class Stufen_hören
             Next
 
         End If
-        If Stoppzahl >= Durchgangszahl_Stufenhoeren Then
+        If Stoppzahl >= Durchgangszahl_Stufenhoeren + 1 Then
             'Zyklusende kann als gesonderter Dialog betrachtet werden
             Zyklus_ende.ShowDialog()
             Textentscheidung()
@@ -315,12 +317,14 @@ Public Class Stufen_hören
             Next
 
         End If
-        If Stoppzahl >= Durchgangszahl_Stufenhoeren Then
+        If Stoppzahl >= Durchgangszahl_Stufenhoeren + 1 Then
             Zyklus_ende.ShowDialog()
             Textentscheidung()
             Stoppzahl = 1
 
-        Else
+        ElseIf Not Timer1.Enabled Then
+            ' While Timer1 runs, the missed task is being played again above, so no new one is
+            ' drawn.
             Aufgabestellen_Stufe()
             Wiederholungsvermeidung()
         End If

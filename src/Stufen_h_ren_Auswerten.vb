@@ -37,6 +37,7 @@ Public Class Stufen_hören_Auswerten
 
             ' The middle line at x=260 lies between both bar starts.
             grafik.DrawLine(kante2, 260, 25, 260, 315)
+            kante.Dispose() : kante1.Dispose() : kante2.Dispose()
 
 
             i = i + 1
@@ -57,6 +58,7 @@ Public Class Stufen_hören_Auswerten
             End If
 
             grafik.DrawLine(kante22, 636, 25, 636, 315)
+            kante20.Dispose() : kante21.Dispose() : kante22.Dispose()
 
 
             x = x + 1

@@ -3,7 +3,7 @@ Public Class Stufensingen2
     Dim Stufenton As Integer
     Dim Aufgabentext As String
     Dim Endton_Stufen As Integer
-    Dim Stoppzahl As Integer
+    Dim Stoppzahl As Integer = 1
     Dim Eingangstext As String
     Private Sub Stufensingen2_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Progress is saved on every close, including the close from cmdEnde.
@@ -49,10 +49,9 @@ Public Class Stufensingen2
         Play_Kadenz()
     End Sub
     Private Sub Grundtonbestimmen()
-        ' Rnd is in [0, 1), so the product is in [1, 12) and CInt rounds it to 1..12. For example,
-        ' 0.04 gives 1.44, which becomes 1. The ends 1 and 12 come up about half as often as the
-        ' other values.
-        Grundton = CInt(Rnd() * 11 + 1)
+        ' Rnd is in [0, 1), so Int(Rnd * 12) is 0..11, each as often, and the key is 1..12. For
+        ' example, 0.04 gives 0.48, which becomes 0 and the key 1.
+        Grundton = CInt(Int(Rnd() * 12) + 1)
     End Sub
     Private Sub Aufgabestellen_Stufe()
         Dim x_Geschlecht As Integer
@@ -96,9 +95,9 @@ Public Class Stufensingen2
                     Abstand = Distanz_Stufen(x)
                 End If
             Next
-            ' This literal must match the major prompt in Textentscheidung exactly, or the cadence
+            ' This literal must match the start of both prompts in Textentscheidung, or the cadence
             ' no longer plays automatically.
-            If lblAufgabe.Text = "Drücke G für weitere Aufgabe in Dur" & vbNewLine & "oder M für weitere Aufgaben in Moll" Then
+            If lblAufgabe.Text.StartsWith("Drücke G für weitere Aufgabe in ") Then
                 Play_Kadenz()
             End If
             lblAufgabe.Text = Aufgabentext

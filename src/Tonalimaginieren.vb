@@ -1,5 +1,5 @@
 Public Class Tonalimaginieren
-    Dim Stoppzahl As Integer
+    Dim Stoppzahl As Integer = 1
 
     Private Sub Tonalimaginieren_singen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Seeds Rnd so the task sequence differs per run.
@@ -143,9 +143,8 @@ Public Class Tonalimaginieren
 
         Next
         Stoppzahl = Stoppzahl + 1
-        ' Stoppzahl starts at 0 but is reset to 1, so the first cycle takes Durchgangszahl+1
-        ' ratings and later cycles take Durchgangszahl. At the pause no new task is set, so the
-        ' learner must press G.
+        ' Stoppzahl starts at 1 and is reset to 1, so every cycle takes Durchgangszahl ratings.
+        ' At the pause no new task is set, so the learner must press G.
         If Stoppzahl >= Durchgangszahl_Tonalimaginieren + 1 Then
             Zyklus_ende.ShowDialog()
             lblAufgabe.Text = "Drücke die Taste G zum Weitermachen"

@@ -14,7 +14,7 @@ Public Class Tonalimaginieren_Trainingslager
         Durchgang = Durchgang + 1
         If Durchgang >= DurchgangszahlTraining_Tonalimaginieren + 1 Then
             Zyklus_ende.ShowDialog()
-            Durchgang = 1
+            Durchgang = 0
         Else
             Abstand_Tonalimaginieren = Distanz_1_Tonalimaginieren(taginfo - 1)
             If Abstand_Tonalimaginieren < 0 Then

@@ -1,8 +1,8 @@
 Public Class Trainingslager_Stufen
 
     ''' <summary>
-    ''' Tag of the last checked degree button, read as semitones added to the tonic. Leitton is -1,
-    ''' one below the tonic.
+    ''' Tag of the degree button checked on the tab shown, read as semitones added to the tonic.
+    ''' Leitton is -1, one below the tonic.
     ''' </summary>
     Dim taginfo As Integer
     Dim Grundton As Integer
@@ -26,11 +26,9 @@ Public Class Trainingslager_Stufen
     End Sub
 
     Private Sub Grundtonbestimmen()
-        ' Rnd() lies in [0, 1), so the value lies in [1, 12) and is rounded to the nearest Integer
-        ' on assignment, giving 1 to 12. For example, 0.95 * 11 + 1 = 11.45 becomes 11. Only half
-        ' an interval rounds to 1 or to 12, so those two come up about half as often as the
-        ' others.
-        Grundton = (Rnd() * 11 + 1)
+        ' Rnd() lies in [0, 1), so Int(Rnd() * 12) is 0 to 11, each as often, and the key is 1 to
+        ' 12. For example, 0.95 * 12 = 11.4 gives 11 and the key 12.
+        Grundton = Int(Rnd() * 12) + 1
     End Sub
 
     Private Sub Radd1_CheckedChanged(sender As Object, e As EventArgs) Handles Radd1.CheckedChanged
@@ -250,8 +248,7 @@ Public Class Trainingslager_Stufen
     End Sub
 
     Private Sub cmdZieltonMoll_Click(sender As Object, e As EventArgs) Handles cmdZieltonMoll.Click
-        ' Same file rule as the major tab. taginfo is shared by both tabs, so it holds whichever
-        ' degree was checked last on either tab.
+        ' Same file rule as the major tab.
         AxWindowsMediaPlayer1.URL = Grundton + 11 + taginfo & ".mp3"
     End Sub
 
@@ -347,5 +344,10 @@ Public Class Trainingslager_Stufen
     Private Sub cmdTonartMoll_Click(sender As Object, e As EventArgs) Handles cmdTonartMoll.Click
         Geschlechtsmarker = "Moll"
         Play_Kadenz()
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        ' Each tab keeps its own checked degree, so taginfo follows the tab that is shown.
+        taginfo = CInt(TabControl1.SelectedTab.Controls.OfType(Of RadioButton)().First(Function(r) r.Checked).Tag)
     End Sub
 End Class

@@ -1,5 +1,5 @@
 Public Class Vierklänge_singen
-    Private Stoppzahl As Integer
+    Private Stoppzahl As Integer = 1
 
     Private Sub Vierklänge_singen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Randomize()
@@ -104,8 +104,7 @@ Public Class Vierklänge_singen
             XML_Speichern_Vierklänge()
         Next i
         Stoppzahl = Stoppzahl + 1
-        ' Stoppzahl starts at 0, so the first summary comes after Durchgangszahl+1 ratings.
-        ' Resetting it to 1 makes later cycles Durchgangszahl ratings (with 10: 11, then 10).
+        ' Stoppzahl starts at 1 and is reset to 1, so every cycle is Durchgangszahl ratings.
         If Stoppzahl >= Durchgangszahl_Vierklänge + 1 Then
             Zyklus_ende.ShowDialog()
             lblAufgabe.Text = "Drücke die Taste G zum Weitermachen"
@@ -170,8 +169,10 @@ Public Class Vierklänge_singen
     End Sub
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         Vierklänge_singen_Optionen.ShowDialog()
-        ' Task data is reread so that changes made in the options dialog take effect.
+        ' Task data and round count are reread so that changes made in the options dialog take
+        ' effect.
         Aufgabenauslesen_Vierklänge()
+        Durchgangszahl_bestimmen_Vierklänge()
     End Sub
     Private Sub CmdSepte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSepte.Click
         Vierklänge_trainieren.AxWindowsMediaPlayer4.URL = Septdatei_Vierklänge

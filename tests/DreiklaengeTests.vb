@@ -104,19 +104,21 @@ Public Class DreiklaengeTests
                       Assert.Equal({13}, Datei.Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Datei.Descendants("Durchgang").First().Value)
                       Assert.All(Levels("Dreiklang.xml"), Sub(l) Assert.Equal(6.0, l))
+                      ' The + below is the second rating, which ends a cycle of 2.
+                      Beim_Zeigen(Of Zyklus_ende)(Sub(z) Return)
                       Nur_die_Aufgabe_und_der_Rücksetzer_gelten(AddressOf Übung.cmdAufgaben_Dreiklänge.PerformClick, Übung.lblAufgabe, "Übermäßiger Dreiklang abwärts", AddressOf Übung.Cmdgut.PerformClick, "Dreiklang.xml", 13)
                       Übung.Close()
 
-                      ' The round count applies when the exercise is opened next.
+                      ' Counted from a fresh opening, every cycle ends after the set count of ratings.
                       Übung = Formulare.Dreiklänge_singen
                       Übung.Show()
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 3
+                      For Runde = 1 To 4
                           Übung.cmdAufgaben_Dreiklänge.PerformClick()
                           Assert.Equal("Übermäßiger Dreiklang abwärts", Übung.lblAufgabe.Text)
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          Assert.Equal(If(Runde = 3, 1, 0), Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                   End Sub)
     End Sub
@@ -133,10 +135,10 @@ Public Class DreiklaengeTests
                               t.OptionenToolStripMenuItem.PerformClick()
                               Assert.Equal("2", Daten("Dreiklang.xml").Descendants("Durchgang").Last().Value)
                               t.RadioButton_Moll_1UK_ab.Checked = True
-                              For Runde = 1 To 3
+                              For Runde = 1 To 6
                                   Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                                   t.cmdAufgabe_Dreiklänge.PerformClick()
-                                  If Runde < 3 Then
+                                  If Runde Mod 3 <> 0 Then
                                       Dim Grundton = Ton(t.AxWindowsMediaPlayer1.URL)
                                       t.cmdKadenzwaehlen.PerformClick()
                                       t.cmdZielton.PerformClick()
@@ -144,8 +146,8 @@ Public Class DreiklaengeTests
                                       Assert.Equal({Grundton, Grundton - 5, Grundton - 9},
                                                    {Ton(t.AxWindowsMediaPlayer3.URL), Ton(t.AxWindowsMediaPlayer2.URL), Ton(t.AxWindowsMediaPlayer1.URL)})
                                       Assert.InRange(Grundton - 9, Tiefton_Dreiklänge, Hochton_Dreiklänge)
-                                      Assert.Equal(0, Zyklusenden)
                                   End If
+                                  Assert.Equal(Runde \ 3, Zyklusenden)
                               Next
                               t.Timer1.Interval = 50
                               t.Timer2.Interval = 50
@@ -155,7 +157,7 @@ Public Class DreiklaengeTests
                               Assert.True(Zeigt(Of Dreiklänge_auswerten)(AddressOf t.AuswertungToolStripMenuItem.PerformClick))
                           End Sub)
                       Übung.AuswertungToolStripMenuItem.PerformClick()
-                      Assert.Equal(1, Zyklusenden)
+                      Assert.Equal(2, Zyklusenden)
                   End Sub)
     End Sub
 

@@ -100,15 +100,14 @@ Public Class IntervalleTests
                       Assert.Equal("2", Daten("intervalle.xml").Descendants("Durchgang").First().Value)
 
                       ' The open exercise takes the saved options: only the switched-on task is
-                      ' drawn, and the cycle ends after the set count (the first after 2 + 1 ratings).
+                      ' drawn, and every cycle, the first too, ends after the set count of ratings.
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 5
+                      For Runde = 1 To 4
                           Übung.cmdKadenzspielen.PerformClick()
                           Assert.Equal("Quinte abwärts", Übung.lblAufgabe.Text)
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          If Runde = 3 Then Assert.Equal(1, Zyklusenden)
-                          If Runde < 3 Then Assert.Equal(0, Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                       Assert.Equal(2, Zyklusenden)
                       Assert.Equal("Drücke die Taste G zum Weitermachen", Übung.lblAufgabe.Text)

@@ -20,6 +20,14 @@ Public Class StufenHoerenTests
                       Dim Vorher = Levels("Hoere_stufen.xml")
                       Übung.Cmdgut.PerformClick()
                       Nur_geändert(Vorher, Levels("Hoere_stufen.xml"), i, -0.1)
+
+                      ' Aufgabe while a task runs plays the cadence, and the new degree after it.
+                      Übung.cmdaufgabe.PerformClick()
+                      Assert.Equal("Dur__" & Grundton & ".mp3", Übung.AxWindowsMediaPlayer1.URL)
+                      Warten(300)
+                      Übung.cmdKadenzwaehlen.PerformClick()
+                      i = Array.IndexOf(Textaufgabe_Stufenhoeren, Übung.lblAufgabe.Text)
+                      Assert.Equal(Grundton + 11 + CInt(Distanz_Stufenhoeren(i)), Ton(Übung.AxWindowsMediaPlayer1.URL))
                       Übung.cmdEnde.PerformClick()
                       Assert.True(Formulare.Aufgabe_wählen.Visible)
                   End Sub)
@@ -30,7 +38,10 @@ Public Class StufenHoerenTests
         Ausführen(Sub()
                       Dim Übung = Formulare.Stufen_hören
                       Übung.Show()
+                      Übung.Timer1.Interval = 50
                       Übung.cmdGeschlechtswahl.PerformClick()
+                      Dim Kadenz = Übung.AxWindowsMediaPlayer1.URL
+                      Warten(300)
                       Übung.cmdKadenzwaehlen.PerformClick()
                       Dim i = Array.IndexOf(Textaufgabe_Stufenhoeren, Übung.lblAufgabe.Text, 10)
                       Assert.InRange(i, 10, 19)
@@ -45,6 +56,11 @@ Public Class StufenHoerenTests
                       Assert.Equal(1, Seite)
                       Assert.Equal(CInt(Distanz_Stufenhoeren(i)), CInt(Gewählt))
                       Nur_geändert(Vorher, Levels("Hoere_stufen.xml"), i, 0.2)
+                      ' The missed task is played again: its cadence, then its degree.
+                      Assert.Equal(Kadenz, Übung.AxWindowsMediaPlayer1.URL)
+                      Assert.Equal(Textaufgabe_Stufenhoeren(i), Übung.lblAufgabe.Text)
+                      Warten(300)
+                      Assert.Equal(Ton(Kadenz.Replace("Moll__", "")) + 11 + CInt(Distanz_Stufenhoeren(i)), Ton(Übung.AxWindowsMediaPlayer1.URL))
                   End Sub)
     End Sub
 
@@ -98,17 +114,17 @@ Public Class StufenHoerenTests
                                                                 End Sub, Übung.lblAufgabe, "hochalterierte zweite Stufe", AddressOf Übung.Cmdgut.PerformClick, "Hoere_stufen.xml", 2)
                       Übung.Close()
 
-                      ' Stufen hören ends its cycle after the set count of ratings.
+                      ' Stufen hören ends every cycle after the set count of ratings.
                       Übung = Formulare.Stufen_hören
                       Übung.Show()
-                      Übung.cmdaufgabe.PerformClick()
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 2
+                      For Runde = 1 To 4
+                          Übung.cmdaufgabe.PerformClick()
                           Übung.cmdKadenzwaehlen.PerformClick()
                           Assert.Equal("hochalterierte zweite Stufe", Übung.lblAufgabe.Text)
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          Assert.Equal(If(Runde = 2, 1, 0), Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                   End Sub)
     End Sub
@@ -149,10 +165,14 @@ Public Class StufenHoerenTests
                                   End If
                               Next
                               Assert.Equal(1, Zyklusenden)
+                              ' After the cadence, the Moll tab plays its own checked degree, the tonic,
+                              ' not the Leitton of the Dur tab.
                               t.TabControl1.SelectedTab = t.TabPageMoll
-                              t.Radm6.Checked = True
                               t.cmdNeueTonartMoll.PerformClick()
                               Dim Mollgrundton = Ton(t.AxWindowsMediaPlayer1.URL.Replace("Moll__", ""))
+                              Warten(300)
+                              Assert.Equal(Mollgrundton + 11, Ton(t.AxWindowsMediaPlayer1.URL))
+                              t.Radm6.Checked = True
                               t.cmdZieltonMoll.PerformClick()
                               Assert.Equal(Mollgrundton + 19, Ton(t.AxWindowsMediaPlayer1.URL))
                               t.cmdTonartMoll.PerformClick()

@@ -127,18 +127,20 @@ Public Class StufenTests
                       Assert.Equal({7, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19}, Daten("stufen.xml").Descendants("Option").Select(Function(o, k) If(o.Value = "True", k, -1)).Where(Function(k) k >= 0))
                       Assert.Equal("2", Daten("stufen.xml").Descendants("Durchgang").First().Value)
                       Assert.All(Levels("stufen.xml"), Sub(l) Assert.Equal(6.0, l))
+                      ' The + below is the second rating, which ends a cycle of 2.
+                      Beim_Zeigen(Of Zyklus_ende)(Sub(z) Return)
                       Nur_die_Aufgabe_und_der_Rücksetzer_gelten(AddressOf Übung.cmdaufgabe.PerformClick, Übung.lblAufgabe, "sechste Stufe", AddressOf Übung.Cmdgut.PerformClick, "stufen.xml", 7)
                       Übung.Close()
 
                       Übung = Formulare.Stufensingen2
                       Übung.Show()
-                      Übung.cmdaufgabe.PerformClick()
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 3
+                      For Runde = 1 To 4
+                          Übung.cmdaufgabe.PerformClick()
                           Assert.Equal("sechste Stufe", Übung.lblAufgabe.Text)
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          Assert.Equal(If(Runde = 3, 1, 0), Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                   End Sub)
     End Sub
@@ -176,10 +178,13 @@ Public Class StufenTests
                                   End If
                               Next
                               Assert.Equal(1, Zyklusenden)
+                              ' The Moll tab plays its own checked degree, the tonic, not the fifth of the Dur tab.
                               t.TabControl1.SelectedTab = t.TabPageMoll
-                              t.Radm3.Checked = True
                               t.cmdNeueTonartMoll.PerformClick()
                               Dim Mollgrundton = Ton(t.AxWindowsMediaPlayer1.URL.Replace("Moll__", ""))
+                              t.cmdZieltonMoll.PerformClick()
+                              Assert.Equal(Mollgrundton + 11, Ton(t.AxWindowsMediaPlayer1.URL))
+                              t.Radm3.Checked = True
                               t.cmdZieltonMoll.PerformClick()
                               Assert.Equal(Mollgrundton + 14, Ton(t.AxWindowsMediaPlayer1.URL))
                               t.cmdTonartMoll.PerformClick()

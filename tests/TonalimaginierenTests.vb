@@ -112,11 +112,11 @@ Public Class TonalimaginierenTests
                       Übung = Formulare.Tonalimaginieren
                       Übung.Show()
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 3
+                      For Runde = 1 To 4
                           Übung.cmdAufgaben_Tonalimaginieren.PerformClick()
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          Assert.Equal(If(Runde = 3, 1, 0), Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                   End Sub)
     End Sub

@@ -109,19 +109,20 @@ Public Class VierklaengeTests
                       Assert.Equal("2", Daten("Vierklänge.xml").Descendants("Durchgang").First().Value)
                       Assert.All(Levels("Vierklänge.xml"), Sub(l) Assert.Equal(6.0, l))
 
-                      ' The exercise reads the options again at once; the round count when it opens.
+                      ' The exercise reads the options again at once. Counted from a fresh opening,
+                      ' every cycle ends after the set count of ratings.
                       Übung.cmdAufgaben_Vierklänge.PerformClick()
                       Assert.Equal(Textaufgabe_Vierklänge(49), Übung.lblAufgabe.Text)
                       Übung.Close()
                       Übung = Formulare.Vierklänge_singen
                       Übung.Show()
                       Dim Zyklusenden = 0
-                      For Runde = 1 To 3
+                      For Runde = 1 To 4
                           Übung.cmdAufgaben_Vierklänge.PerformClick()
                           Assert.Equal(Textaufgabe_Vierklänge(49), Übung.lblAufgabe.Text)
                           Beim_Zeigen(Of Zyklus_ende)(Sub(z) Zyklusenden += 1)
                           Übung.Cmdgut.PerformClick()
-                          Assert.Equal(If(Runde = 3, 1, 0), Zyklusenden)
+                          Assert.Equal(Runde \ 2, Zyklusenden)
                       Next
                   End Sub)
     End Sub
