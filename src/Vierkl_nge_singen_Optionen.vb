@@ -1,6 +1,5 @@
 Imports System.Math
 Partial Public Class Vierklänge_singen_Optionen
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Copies the saved on/off state of each of the eighty exercises into its checkbox. Checkbox N

@@ -1,6 +1,4 @@
 Partial Public Class Vierklänge_trainieren
-    Inherits Form
-
 
     ''' <summary>
     ''' Holds the Tag of the most recently checked option button, converted to Integer. With no

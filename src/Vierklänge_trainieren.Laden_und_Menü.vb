@@ -1,5 +1,4 @@
 Partial Public Class Vierklänge_trainieren
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Sets up a practice session: fixes the number of runs, seeds the random generator, then

@@ -1,5 +1,4 @@
 Partial Public Class Vierklänge_singen_Optionen
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents NumDurchgangszahl_Vierklänge As System.Windows.Forms.NumericUpDown
 

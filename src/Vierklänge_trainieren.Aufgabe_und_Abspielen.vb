@@ -1,5 +1,4 @@
 Partial Public Class Vierklänge_trainieren
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents RadioButton69 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton70 As System.Windows.Forms.RadioButton

@@ -1,5 +1,4 @@
 Partial Public Class Vierklänge_singen_Optionen
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Writes the dialog's state into the shared seventh-chord settings document, then saves it.
