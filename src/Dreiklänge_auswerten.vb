@@ -27,7 +27,7 @@ Public Class Dreiklänge_auswerten
     End Sub
 
 
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Dreiklänge_auswerten_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         ' Indices 0 to 9 are upward; y = 45 + x*30 centres each 20 px bar on its label row.
         For x As Integer = 0 To 9

@@ -199,7 +199,7 @@ Public Class Dreiklänge_trainieren
         End If
     End Sub
 
-    Private Sub cmdKadenzspielen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAufgabe_Dreiklänge.Click
+    Private Sub cmdAufgabe_Dreiklänge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAufgabe_Dreiklänge.Click
         Aufgabe()
     End Sub
 

@@ -10,7 +10,7 @@ Public Class Höre_Stufen_auswerten
             Level_Stufen(i + 10) = gemeinsameaufgaben_Stufen.XDoc_Stufen...<Intervalldaten>.<Aufgaben>.<Moll>.<Aufgabe>(i).<Level>.Value
         Next
     End Sub
-    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub Höre_Stufen_auswerten_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' Reading again on every paint keeps the bars in step with the current progress data.
         Datenauslesen_Stufen()
         Dim myPen1, myPen2, myPen3 As Pen
@@ -52,7 +52,7 @@ Public Class Höre_Stufen_auswerten
             myPen1.Dispose() : myPen2.Dispose() : myPen3.Dispose()
         Next
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Höre_Stufen_auswerten_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Datenauslesen_Stufen()
     End Sub
 

@@ -169,12 +169,12 @@ Public Class Hören_Stufen_Trainieren
         Me.Close()
     End Sub
 
-    Private Sub Trainingslager_Stufen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Hören_Stufen_Trainieren_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Runs on every way of closing, whether by the Ende buttons or the window frame.
         XML_Speichern_Stufen() ' Aufruf der Sub beim Schließen des Fensters
 
     End Sub
-    Private Sub Trainingslager_Stufen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Hören_Stufen_Trainieren_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         cmdTonartMoll.Text = "&1" & vbNewLine & "Tonart"
         cmdZieltonMoll.Text = "&2" & vbNewLine & "Stufe"

@@ -24,7 +24,7 @@ Public Class Intervalle_auswerten
 
     End Sub
 
-    Private Sub Form1_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Intervalle_auswerten_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         Dim RectF_Balken1, BT_Balken1, AL_Balken1 As Pen
 

@@ -3,7 +3,7 @@ Public Class Optionen_Vierklänge_trainieren
     ''' <summary>
     ''' Saves on every close, title-bar X included, so Speichern only has to close the form.
     ''' </summary>
-    Private Sub vierklänge_Optionen_Trainieren_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Optionen_Vierklänge_trainieren_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         DurchgangszahlTraining_bestimmen_Vierklänge()
         ' Index 1 is the second Durchgang element, the training count that
@@ -12,7 +12,7 @@ Public Class Optionen_Vierklänge_trainieren
         XML_Speichern_Vierklänge()
 
     End Sub
-    Private Sub vierklänge_Optionen_Trainieren_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Optionen_Vierklänge_trainieren_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DurchgangszahlTraining_bestimmen_Vierklänge()
         ' A stored count outside the control's range of 1 to 100 makes this assignment throw.
         NumDurchgangszahlTraining_vierklänge.Value = DurchgangszahlTraining_Vierklänge

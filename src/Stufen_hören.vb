@@ -148,7 +148,7 @@ Public Class Stufen_hören
 
             Else
 
-                ' An empty label marks a running task; Button1_Click checks for it to replay the
+                ' An empty label marks a running task; cmdaufgabe_Click checks for it to replay the
                 ' cadence. While Timer1 runs, a cadence is playing and its tick plays the degree.
                 lblAufgabe.Text = ""
 
@@ -173,7 +173,7 @@ Public Class Stufen_hören
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdaufgabe.Click
+    Private Sub cmdaufgabe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdaufgabe.Click
         If lblAufgabe.Text = "" Then
             Play_Kadenz()
             Timer1.Start()

@@ -16,7 +16,7 @@ Public Class Stufen_hören_Auswerten
         Loop Until x = 10
     End Sub
 
-    Private Sub Form1_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Stufen_hören_Auswerten_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Levels are re-read on every repaint.
         Datenauslesen_Stufenhoeren()
         Dim i As Integer = 0

@@ -112,7 +112,7 @@ Public Class Stufensingen2
     End Sub
 
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles cmdaufgabe.Click
+    Private Sub cmdaufgabe_Click(sender As System.Object, e As System.EventArgs) Handles cmdaufgabe.Click
         If lblAufgabe.Text = "" Then Play_Kadenz()
         Aufgabestellen_Stufe()
         Wiederholungsvermeidung()

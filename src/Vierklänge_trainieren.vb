@@ -514,7 +514,7 @@ Partial Public Class Vierklänge_trainieren
     ''' One handler serves four buttons, each of which plays the root. Removing a name from the
     ''' Handles list silently disconnects that button.
     ''' </summary>
-    Private Sub cmdKadenzwaehlen_Click(sender As Object, e As EventArgs) Handles cmd1.Click, Button6.Click, Button13.Click, Button20.Click
+    Private Sub cmd1_Click(sender As Object, e As EventArgs) Handles cmd1.Click, Button6.Click, Button13.Click, Button20.Click
         ' A choice that differs from the current task starts a new task instead of playing. So the
         ' first press after changing the option plays no root from this branch, and only a later
         ' press with matching values does.

@@ -1,6 +1,6 @@
 Public Class formoptionenstufen
 
-    Private Sub formOptionen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub formoptionenstufen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         gemeinsameaufgaben_Stufen.Duraufgaben_auslesen()
