@@ -32,74 +32,74 @@ Public Class Trainingslager_Stufen
     End Sub
 
     Private Sub Radd1_CheckedChanged(sender As Object, e As EventArgs) Handles Radd1.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
         ' CheckedChanged fires for the button being unchecked as well. Without this check, the old
         ' button's tag could overwrite the new one.
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD2_CheckedChanged(sender As Object, e As EventArgs) Handles RadD2.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD2ha_CheckedChanged(sender As Object, e As EventArgs) Handles RadD2ha.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD3_CheckedChanged(sender As Object, e As EventArgs) Handles RadD3.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD4_CheckedChanged(sender As Object, e As EventArgs) Handles RadD4.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD4ha_CheckedChanged(sender As Object, e As EventArgs) Handles RadD4ha.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD5_CheckedChanged(sender As Object, e As EventArgs) Handles RadD5.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD6_CheckedChanged(sender As Object, e As EventArgs) Handles RadD6.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD7ta_CheckedChanged(sender As Object, e As EventArgs) Handles RadD7ta.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub RadD7_CheckedChanged(sender As Object, e As EventArgs) Handles RadD7.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
@@ -259,72 +259,72 @@ Public Class Trainingslager_Stufen
     End Sub
 
     Private Sub Radm1_CheckedChanged(sender As Object, e As EventArgs) Handles Radm1.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm2_CheckedChanged(sender As Object, e As EventArgs) Handles Radm2.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm3_CheckedChanged(sender As Object, e As EventArgs) Handles Radm3.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm4_CheckedChanged(sender As Object, e As EventArgs) Handles Radm4.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm4ha_CheckedChanged(sender As Object, e As EventArgs) Handles Radm4ha.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm5_CheckedChanged(sender As Object, e As EventArgs) Handles Radm5.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm6_CheckedChanged(sender As Object, e As EventArgs) Handles Radm6.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm6ha_CheckedChanged(sender As Object, e As EventArgs) Handles Radm6ha.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm7_CheckedChanged(sender As Object, e As EventArgs) Handles Radm7.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
     Private Sub Radm7ha_CheckedChanged(sender As Object, e As EventArgs) Handles Radm7ha.CheckedChanged
-        Dim tauschvariable As RadioButton = DirectCast(sender, RadioButton)
-        If tauschvariable.Checked Then
-            taginfo = CInt(tauschvariable.Tag)
+        Dim radio As RadioButton = DirectCast(sender, RadioButton)
+        If radio.Checked Then
+            taginfo = CInt(radio.Tag)
         End If
     End Sub
 
